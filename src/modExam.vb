@@ -68,13 +68,13 @@ Module modExam
 
         Dim start, last As Integer
 
-        If Not File.Exists("Questions\" & fileName) Then
+        If Not File.Exists(IO.Path.Combine("Questions", fileName)) Then
             MsgBox("Exam not yet available")
             fileError = True
             Return tmpExamSet
         End If
 
-        oRead = File.OpenText("Questions\" & fileName)
+        oRead = File.OpenText(IO.Path.Combine("Questions", fileName))
 
         tmpExamSet.title = "Test Exam"
         tmpExamSet.disclaimer = "Don't use elsewhere."
@@ -135,6 +135,9 @@ Module modExam
     End Function
 
     Public Sub randomizeQuestions()
+        If RANDOMIZE_QUESTIONS Then
+            shuffle(examSet.questions, 1)
+        End If
     End Sub
 
     Private Sub shuffle(ByRef examSetToBeShuffled As Array, ByVal numberOfTimesToShuffle As Integer)
@@ -236,7 +239,7 @@ Module modExam
         frmMain.lblAnswerB.Text = tempQuestion.answerB
         frmMain.lblAnswerC.Text = tempQuestion.answerC
         frmMain.lblAnswerD.Text = tempQuestion.answerD
-        If Not String.IsNullOrEmpty(tempQuestion.imgPath) AndAlso File.Exists("Questions\" & tempQuestion.imgPath) Then
+        If Not String.IsNullOrEmpty(tempQuestion.imgPath) AndAlso File.Exists(IO.Path.Combine("Questions", tempQuestion.imgPath)) Then
             frmMain.lblImgPath.Text = tempQuestion.imgPath
             frmMain.btnViewDiagram.Visible = True
         End If
