@@ -5,8 +5,14 @@ Public Class frmMain
     'Stores the string to be printed on the results page
     Private StringToPrint As String
 
+    'Mono raises Load again each time the window handle is recreated, as setting ShowInTaskbar
+    'does, so the form is set up on the first Load only.
+    Private blnLoaded As Boolean
+
     Private Sub frmMain_Load(ByVal sender As Object, _
                              ByVal e As System.EventArgs) Handles MyBase.Load
+        If blnLoaded Then Return
+        blnLoaded = True
 
         ' Only the exact argument "runsilent" starts the form invisible and off the taskbar,
         ' leaving just the tray icon.
