@@ -1,0 +1,67 @@
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Drives the program's forms as a user would: clicks and timer ticks go through the events that
+''' frmMain's handlers are wired to.
+''' </summary>
+Friend Module Ui
+
+    ''' <summary>
+    ''' A fresh default frmMain, shown, as modExam reaches it from this thread, with no exam left
+    ''' running by an earlier test.
+    ''' </summary>
+    Function ShowMain() As frmMain
+        SelraBex.My.MyProject.Forms.frmMain = Nothing
+        Dim form As frmMain = SelraBex.My.MyProject.Forms.frmMain
+        form.Show()
+        stopExamEarly()
+        Return form
+    End Function
+
+
+    Function Main() As frmMain
+        Return SelraBex.My.MyProject.Forms.frmMain
+    End Function
+
+    Sub Click(ByVal target As Object)
+        Raise(target, "OnClick", EventArgs.Empty)
+    End Sub
+
+    Sub Tick(ByVal timer As Timer)
+        Raise(timer, "OnTick", EventArgs.Empty)
+    End Sub
+
+    Sub Raise(ByVal target As Object, ByVal onEvent As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
+    End Sub
+
+    ''' <summary>Runs action while a timer closes each modal dialog it opens; returns their types.</summary>
+    Function CloseDialogs(ByVal action As Action) As List(Of Type)
+        Dim closed As New List(Of Type)
+        Using closer As New Timer With {.Interval = 200}
+            AddHandler closer.Tick, Sub()
+                                        For Each dialog As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
+                                            closed.Add(dialog.GetType())
+                                            dialog.Close()
+                                        Next
+                                    End Sub
+            closer.Start()
+            action()
+        End Using
+        Return closed
+    End Function
+
+    ''' <summary>Start Exam, then the question's correct answer or a wrong one, and Next, for each question.</summary>
+    Sub StartAndAnswer(ByVal questions As Integer, ByVal correct As Integer)
+        Click(Main.btnRandomExam)
+        For i As Integer = 0 To questions - 1
+            Dim key As String = examSet.questions(i).correctAnswer
+            Dim answer As String = If(i < correct, key, If(key = "A", "B", "A"))
+            Click(Main.GroupBox1.Controls("lblAnswer" & answer))
+            Click(Main.btnNext)
+        Next
+    End Sub
+
+End Module
