@@ -139,8 +139,8 @@ Public Class ExamTests
         ShowMain()
         IO.Directory.Move("Questions", "Questions.away")
         Try
-            Dim dialogs As List(Of Type) = CloseDialogs(Sub() Click(Main.btnRandomExam))
-            Assert.Single(dialogs)
+            Click(Main.btnRandomExam)
+            Assert.Single(Dialogs)
         Finally
             IO.Directory.Move("Questions.away", "Questions")
         End Try

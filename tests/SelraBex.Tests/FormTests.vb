@@ -30,12 +30,19 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub TrayDoubleClickShowsWindowAndExitEndsMessageLoop()
+    Public Sub TrayDoubleClickBringsBackSilentStartAndExitEndsMessageLoop()
         Dim log As String = IO.Path.GetFullPath("browser.log")
-        ShowMain().Hide()
+        ShowMain()
+        Click(Main.btnRandomExam)
+        ' As the runsilent start leaves the window; Mono recreates the handle and raises Load again.
+        Main.Opacity = 0
+        Main.ShowInTaskbar = False
+        Main.Hide()
         Raise(Main.NotifyIcon1, "OnDoubleClick", EventArgs.Empty)
         Assert.True(Main.Visible)
         Assert.Equal(1.0, Main.Opacity)
+        Assert.True(Main.ShowInTaskbar)
+        Assert.True(Main.pnlExamQuestions.Visible)
 
         IO.File.Delete(log)
         Dim timedOut As Boolean = False
@@ -60,8 +67,10 @@ Public Class FormTests
     Public Sub PopupShowsOnFirstTickOnly()
         ShowMain()
         LastDisplayed = Nothing
-        Assert.Equal({GetType(frmPopup)}, CloseDialogs(Sub() Tick(Main.tmrPopup)))
-        Assert.Empty(CloseDialogs(Sub() Tick(Main.tmrPopup)))
+        Tick(Main.tmrPopup)
+        Assert.Equal({GetType(frmPopup)}, Dialogs)
+        Tick(Main.tmrPopup)
+        Assert.Empty(Dialogs)
     End Sub
 
     <Fact>

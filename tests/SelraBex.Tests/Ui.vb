@@ -20,7 +20,6 @@ Friend Module Ui
         Return form
     End Function
 
-
     Function Main() As frmMain
         Return SelraBex.My.MyProject.Forms.frmMain
     End Function
@@ -33,25 +32,25 @@ Friend Module Ui
         Raise(timer, "OnTick", EventArgs.Empty)
     End Sub
 
-    Sub Raise(ByVal target As Object, ByVal onEvent As String, ByVal e As EventArgs)
-        target.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
-    End Sub
+    ''' <summary>
+    ''' The types of the modal dialogs that the last Click, Tick or Raise opened. Each is closed, so
+    ''' that a message box fails a test rather than hanging it.
+    ''' </summary>
+    Public Dialogs As New List(Of Type)
 
-    ''' <summary>Runs action while a timer closes each modal dialog it opens; returns their types.</summary>
-    Function CloseDialogs(ByVal action As Action) As List(Of Type)
-        Dim closed As New List(Of Type)
+    Sub Raise(ByVal target As Object, ByVal onEvent As String, ByVal e As EventArgs)
+        Dialogs.Clear()
         Using closer As New Timer With {.Interval = 200}
             AddHandler closer.Tick, Sub()
                                         For Each dialog As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
-                                            closed.Add(dialog.GetType())
+                                            Dialogs.Add(dialog.GetType())
                                             dialog.Close()
                                         Next
                                     End Sub
             closer.Start()
-            action()
+            target.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
         End Using
-        Return closed
-    End Function
+    End Sub
 
     ''' <summary>Start Exam, then the question's correct answer or a wrong one, and Next, for each question.</summary>
     Sub StartAndAnswer(ByVal questions As Integer, ByVal correct As Integer)
