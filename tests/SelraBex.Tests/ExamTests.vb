@@ -67,9 +67,7 @@ Public Class ExamTests
         Assert.False(Main.pnlEndExam.Visible)
         Assert.True(Main.pnlExamQuestions.Visible)
 
-        Click(Main.btnEndExam)
-        Main.rdoGrade.Checked = True
-        Click(Main.btnEndOK)
+        EndExamAndGrade()
         Assert.True(Main.pnlResults.Visible)
         Assert.Equal("200", Main.lblIncorrect.Text)
 
@@ -94,9 +92,7 @@ Public Class ExamTests
         Assert.DoesNotContain("Q201:", Main.txtResultsBox.Text)
 
         StartAndAnswer(123, 123)
-        Click(Main.btnEndExam)
-        Main.rdoGrade.Checked = True
-        Click(Main.btnEndOK)
+        EndExamAndGrade()
         Assert.Equal({"123", "77", "61.5%", "Fail"}, {Main.lblCorrect.Text, Main.lblIncorrect.Text, Main.lblPercentage.Text, Main.lblPassFail.Text})
         Assert.Contains("Q124: " & examSet.questions(123).question & Environment.NewLine & "You failed to provide an answer." & Environment.NewLine, Main.txtResultsBox.Text)
     End Sub
@@ -124,9 +120,7 @@ Public Class ExamTests
         Assert.Equal("-1", examSet.questions(0).chosenAnswer)
         Assert.True(Main.tmrMain.Enabled)
 
-        Click(Main.btnEndExam)
-        Main.rdoGrade.Checked = True
-        Click(Main.btnEndOK)
+        EndExamAndGrade()
         Click(Main.btnResultsStartScreen)
         Assert.False(Main.pnlResults.Visible)
         Assert.False(Main.pnlExamQuestions.Visible)

@@ -63,4 +63,10 @@ Friend Module Ui
         Next
     End Sub
 
+    Sub EndExamAndGrade()
+        Click(Main.btnEndExam)
+        Main.rdoGrade.Checked = True
+        Click(Main.btnEndOK)
+    End Sub
+
 End Module
