@@ -258,6 +258,9 @@ Public Class frmMain
         If Me.Visible = True Then
             System.Diagnostics.Process.Start("http://www.trainingsite.example")
         End If
+        ' Mono's ExitThread disposes only the visible forms, and a tray icon left to the finalizer
+        ' hangs or crashes the runtime's shutdown, so the icon is disposed here.
+        NotifyIcon1.Dispose()
         ' Ends the message loop directly, because going through Close would be cancelled by
         ' FormClosing.
         Application.ExitThread()
