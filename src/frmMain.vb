@@ -258,8 +258,8 @@ Public Class frmMain
         If Me.Visible = True Then
             System.Diagnostics.Process.Start("http://www.trainingsite.example")
         End If
-        ' Mono's ExitThread disposes only the visible forms, and a tray icon left to the finalizer
-        ' hangs or crashes the runtime's shutdown, so the icon is disposed here.
+        ' A tray icon left to the finalizer hangs or crashes Mono's shutdown, so it is disposed
+        ' here, while the message loop still runs.
         NotifyIcon1.Dispose()
         ' Ends the message loop directly, because going through Close would be cancelled by
         ' FormClosing.

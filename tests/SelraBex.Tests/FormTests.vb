@@ -5,6 +5,7 @@ Public Class FormTests
 
     <Fact>
     Public Sub StartOpensMainFormOnWelcomeScreen()
+        SelraBex.My.MyProject.Forms.frmMain = Nothing
         Dim app As New SelraBex.My.MyApplication()
         app.GetType().GetMethod("OnCreateMainForm", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(app, Nothing)
         Dim form As Form = CType(GetType(Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase).GetProperty("MainForm", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(app), Form)
