@@ -75,9 +75,7 @@ Public Class ExamTests
         Click(Main.btnEndExam)
         Assert.True(Main.rdoClose.Checked)
         Click(Main.btnEndOK)
-        Assert.False(Main.pnlExamQuestions.Visible)
-        Assert.False(Main.tmrMain.Enabled)
-        Assert.True(Main.pnlWelcomeScreen.Visible)
+        AssertOnStartScreen()
     End Sub
 
     <Fact>
@@ -122,10 +120,7 @@ Public Class ExamTests
 
         EndExamAndGrade()
         Click(Main.btnResultsStartScreen)
-        Assert.False(Main.pnlResults.Visible)
-        Assert.False(Main.pnlExamQuestions.Visible)
-        Assert.True(Main.pnlWelcomeScreen.Visible)
-        Assert.False(Main.tmrMain.Enabled)
+        AssertOnStartScreen()
     End Sub
 
     <Fact>
@@ -138,9 +133,7 @@ Public Class ExamTests
         Finally
             IO.Directory.Move("Questions.away", "Questions")
         End Try
-        Assert.False(Main.pnlExamQuestions.Visible)
-        Assert.True(Main.pnlWelcomeScreen.Visible)
-        Assert.False(Main.tmrMain.Enabled)
+        AssertOnStartScreen()
 
         Click(Main.btnRandomExam)
         Assert.True(Main.pnlExamQuestions.Visible)

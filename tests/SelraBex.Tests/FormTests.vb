@@ -12,9 +12,7 @@ Public Class FormTests
         Assert.Same(Main(), form)
 
         form.Show()
-        Assert.True(Main.pnlWelcomeScreen.Visible)
-        Assert.False(Main.pnlExamQuestions.Visible)
-        Assert.False(Main.pnlResults.Visible)
+        AssertOnStartScreen()
         Assert.NotNull(form.Icon)
     End Sub
 

@@ -63,6 +63,13 @@ Friend Module Ui
         Next
     End Sub
 
+    Sub AssertOnStartScreen()
+        Assert.True(Main.pnlWelcomeScreen.Visible)
+        Assert.False(Main.pnlExamQuestions.Visible)
+        Assert.False(Main.pnlResults.Visible)
+        Assert.False(Main.tmrMain.Enabled)
+    End Sub
+
     Sub EndExamAndGrade()
         Click(Main.btnEndExam)
         Main.rdoGrade.Checked = True
