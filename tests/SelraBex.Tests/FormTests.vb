@@ -42,6 +42,9 @@ Public Class FormTests
         Assert.Equal(1.0, Main.Opacity)
         Assert.True(Main.ShowInTaskbar)
         Assert.True(Main.pnlExamQuestions.Visible)
+        Raise(Main.NotifyIcon1, "OnMouseUp", New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))
+        Assert.True(Main.ContextMenuStrip1.Visible)
+        Main.ContextMenuStrip1.Close()
 
         IO.File.Delete(log)
         Dim timedOut As Boolean = False
