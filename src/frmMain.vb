@@ -204,9 +204,11 @@ Public Class frmMain
     End Sub
 
     Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' A logoff, shutdown or Task Manager close goes ahead.
+        If e.CloseReason <> CloseReason.UserClosing Then Return
         System.Diagnostics.Process.Start("http://www.trainingsite.example")
         ' Cancelling the close keeps the process alive in the tray, so Quit and the title-bar
-        ' close only hide the window and open the site; the tray Exit item is the only way out.
+        ' close only hide the window and open the site; the tray Exit item is the user's way out.
         e.Cancel = True
         Me.Hide()
 

@@ -79,54 +79,56 @@ Module modExam
         tmpExamSet.title = "Test Exam"
         tmpExamSet.disclaimer = "Don't use elsewhere."
 
-        For i As Integer = 0 To QUESTIONS_PER_EXAM - 1
-            tmp = String.Empty
-            tmpQuestion.question = String.Empty
-            tmpQuestion.imgPath = String.Empty
+        Try
+            For i As Integer = 0 To QUESTIONS_PER_EXAM - 1
+                tmp = String.Empty
+                tmpQuestion.question = String.Empty
+                tmpQuestion.imgPath = String.Empty
 
-            If oRead.Peek() <> -1 Then tmpQuestion.question = oRead.ReadLine()
-            ' The line must start with a number followed by a period. Without a period, IndexOf
-            ' returns -1 and Substring throws. An empty line at end of file fails the same way, so
-            ' the file must hold all 225 blocks.
-            tmpQuestion.number = CInt(tmpQuestion.question.Substring(0, tmpQuestion.question.IndexOf(".")))
+                If oRead.Peek() <> -1 Then tmpQuestion.question = oRead.ReadLine()
+                ' The line must start with a number followed by a period. Without a period, IndexOf
+                ' returns -1 and Substring throws. An empty line at end of file fails the same way, so
+                ' the file must hold all 225 blocks.
+                tmpQuestion.number = CInt(tmpQuestion.question.Substring(0, tmpQuestion.question.IndexOf(".")))
 
-            ' Skips the period and the space after it, so the text starts two characters past the
-            ' first period.
-            tmp = tmpQuestion.question.Substring(tmpQuestion.question.IndexOf(".") + 2) 'minus the number and ". "
-            start = tmp.IndexOf("#IMG:")
-            ' The tag is taken only when some text comes before it; a tag at index 0 stays in the
-            ' question text. A "#IMG:" with no later "#!" makes last -1 and the Substring throws.
-            If start > 0 Then
-                last = tmp.IndexOf("#!", start)
-                ' 5 is the length of "#IMG:" and 2 the length of "#!". For "What is X?
-                ' #IMG:d1.png#!", start is 11 and last is 22, so the path is 6 characters
-                ' ("d1.png") and 13 characters are removed, leaving the trailing space.
-                tmpQuestion.imgPath = tmp.Substring(start + 5, last - start - 5)
-                tmp = tmp.Remove(start, last - start + 2)
-            End If
-            tmpQuestion.question = tmp
+                ' Skips the period and the space after it, so the text starts two characters past the
+                ' first period.
+                tmp = tmpQuestion.question.Substring(tmpQuestion.question.IndexOf(".") + 2) 'minus the number and ". "
+                start = tmp.IndexOf("#IMG:")
+                ' The tag is taken only when some text comes before it; a tag at index 0 stays in the
+                ' question text. A "#IMG:" with no later "#!" makes last -1 and the Substring throws.
+                If start > 0 Then
+                    last = tmp.IndexOf("#!", start)
+                    ' 5 is the length of "#IMG:" and 2 the length of "#!". For "What is X?
+                    ' #IMG:d1.png#!", start is 11 and last is 22, so the path is 6 characters
+                    ' ("d1.png") and 13 characters are removed, leaving the trailing space.
+                    tmpQuestion.imgPath = tmp.Substring(start + 5, last - start - 5)
+                    tmp = tmp.Remove(start, last - start + 2)
+                End If
+                tmpQuestion.question = tmp
 
 
-            If oRead.Peek() <> -1 Then tmpQuestion.answerA = oRead.ReadLine()
-            If oRead.Peek() <> -1 Then tmpQuestion.answerB = oRead.ReadLine()
-            If oRead.Peek() <> -1 Then tmpQuestion.answerC = oRead.ReadLine()
-            If oRead.Peek() <> -1 Then tmpQuestion.answerD = oRead.ReadLine()
-            If oRead.Peek() <> -1 Then tmpString = oRead.ReadLine()
+                If oRead.Peek() <> -1 Then tmpQuestion.answerA = oRead.ReadLine()
+                If oRead.Peek() <> -1 Then tmpQuestion.answerB = oRead.ReadLine()
+                If oRead.Peek() <> -1 Then tmpQuestion.answerC = oRead.ReadLine()
+                If oRead.Peek() <> -1 Then tmpQuestion.answerD = oRead.ReadLine()
+                If oRead.Peek() <> -1 Then tmpString = oRead.ReadLine()
 
-            ' The letter is the character at index 5 of the line after answer D, so that line
-            ' needs at least 6 characters. The letter must be "A" to "D" in upper case, because
-            ' marking compares it with those strings.
-            tmpQuestion.correctAnswer = tmpString.Substring(5, 1)
-            ' "-1" marks a question as unanswered; populateExam and calcResults both test for this
-            ' exact string.
-            tmpQuestion.chosenAnswer = "-1"
-            ' Each block is seven lines: question, four answers, key line and a blank separator.
-            ' Skipping this read would shift every later question by one line.
-            oRead.ReadLine() 'read the blank line
-            tmpExamSet.questions(i) = tmpQuestion
-        Next
-
-        oRead.Close()
+                ' The letter is the character at index 5 of the line after answer D, so that line
+                ' needs at least 6 characters. The letter must be "A" to "D" in upper case, because
+                ' marking compares it with those strings.
+                tmpQuestion.correctAnswer = tmpString.Substring(5, 1)
+                ' "-1" marks a question as unanswered; populateExam and calcResults both test for this
+                ' exact string.
+                tmpQuestion.chosenAnswer = "-1"
+                ' Each block is seven lines: question, four answers, key line and a blank separator.
+                ' Skipping this read would shift every later question by one line.
+                oRead.ReadLine() 'read the blank line
+                tmpExamSet.questions(i) = tmpQuestion
+            Next
+        Finally
+            oRead.Close()
+        End Try
 
         tmpExamSet.currentQuestion = 0
         tmpExamSet.totalCorrect = 0

@@ -26,6 +26,10 @@ Public Class FormTests
 
         Assert.False(Main.Visible)
         Assert.Equal("http://www.trainingsite.example", WaitForLine(log))
+
+        Dim shutdown As New FormClosingEventArgs(CloseReason.WindowsShutDown, False)
+        Raise(Main, "OnFormClosing", shutdown)
+        Assert.False(shutdown.Cancel)
     End Sub
 
     <Fact>
