@@ -246,7 +246,7 @@ Public Class frmMain
 
     End Sub
 
-    Private Sub NotifyIcon1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon1.MouseUp
+    Private Sub NotifyIcon1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon1.MouseUp
         ' MouseUp, because Mono's NotifyIcon stops raising MouseClick after its first double-click.
         If e.Button = Windows.Forms.MouseButtons.Right Then
             ' The menu is not attached to NotifyIcon1, so it is shown here at the cursor.
