@@ -360,7 +360,6 @@ Module modExam
 
                 currentExamSet.currentQuestion -= 1
 
-                Dim currentQuestion As examQuestion = currentExamSet.questions(currentExamSet.currentQuestion - 1)
                 questionCounter -= 1
                 questionsLeft += 1
 
@@ -373,7 +372,6 @@ Module modExam
     End Sub
 
     Public Sub stopExamEarly()
-        Dim finalScore As Integer = 0
         frmMain.tmrMain.Enabled = False
 
         questionCounter = 1
@@ -383,7 +381,6 @@ Module modExam
 
     Public Sub calcResults()
         Dim currentQuestion As examQuestion
-        Dim tmpExamSet As examSet = currentExamSet
         Dim correct, incorrect As Integer
         Dim passfail As Decimal
         correct = 0
